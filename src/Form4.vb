@@ -1,0 +1,8 @@
+Public Class Form4
+
+    'Function Close for Button OK'
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+
+End Class
