@@ -11,7 +11,7 @@ Public Class Form1
     Private Declare Function GetWindowsDirectory Lib "kernel32" Alias _
                             "GetWindowsDirectoryA" _
                             (ByVal lpBuffer As String, _
-                            ByVal nSize As Long) As Long
+                            ByVal nSize As Integer) As Integer
 
     ''' <summary>
     ''' Fills a 255-character buffer of spaces through the API. Callers must trim both the spaces

@@ -3,17 +3,17 @@
 #include <stdlib.h>
 #include <string.h>
 
-/* The Windows folder is the environment variable windir, as Restore reads it. The Declare's nSize
- * and result are VB Long, 64 bits. Like Windows, a buffer too small gets nothing and the answer is
+/* The Windows folder is the environment variable windir, as Restore reads it. nSize and the result
+ * are 32-bit UINT, as on Windows. Like Windows, a buffer too small gets nothing and the answer is
  * the size it needs. */
-long long GetWindowsDirectoryA(char *buffer, long long size)
+unsigned int GetWindowsDirectoryA(char *buffer, unsigned int size)
 {
     const char *windir = getenv("windir");
-    long long length;
+    unsigned int length;
 
     if (windir == NULL)
         return 0;
-    length = (long long)strlen(windir);
+    length = (unsigned int)strlen(windir);
     if (length + 1 > size)
         return length + 1;
     memcpy(buffer, windir, length + 1);
