@@ -164,9 +164,9 @@ Public Class Form1
             ' The image is converted to a temporary file first, so its size can be measured
             ' without touching the logon folder.
             newFile = FileIO.FileSystem.GetTempFileName
-            Dim bmp As New Bitmap(FileSelectionBox.Text)
-            bmp.Save(newFile, System.Drawing.Imaging.ImageFormat.Jpeg)
-            bmp.Dispose()
+            Using bmp As New Bitmap(FileSelectionBox.Text)
+                bmp.Save(newFile, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
             fileCheck = New FileInfo(newFile)
 
             ' 262144 is 256 × 1024 bytes, so 256 KB. The limit is checked on the re-encoded JPEG,
@@ -185,8 +185,9 @@ Public Class Form1
                 fileCheck.Delete()
             End If
         Catch ex As Exception
-            ' Any failure to load or convert the image ends Apply silently, before anything is
-            ' written.
+            ' Any failure to load or convert the image ends Apply, before anything is written.
+            If File.Exists(newFile) Then File.Delete(newFile)
+            MessageBox.Show("7logonChanger Not support the Image format . 7LogoNChangeR cannot convert it to .JPG Format For Change The Logon Background . Please select another Image Format.", "Error - Incorrect Format", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
         If UseScreenCheck.Checked Then
@@ -201,14 +202,14 @@ Public Class Form1
         Dim strpic As String
         Try
             strpic = ruta & "System32\oobe\info\backgrounds\backgroundDefault.jpg"
-            Dim bmp As New Bitmap(FileSelectionBox.Text)
-            If My.Computer.FileSystem.FileExists(strpic) Then
-                ' Any existing background file is deleted first, so the save always replaces it.
-                My.Computer.FileSystem.DeleteFile(strpic)
-            End If
+            Using bmp As New Bitmap(FileSelectionBox.Text)
+                If My.Computer.FileSystem.FileExists(strpic) Then
+                    ' Any existing background file is deleted first, so the save always replaces it.
+                    My.Computer.FileSystem.DeleteFile(strpic)
+                End If
 
-            bmp.Save(strpic, System.Drawing.Imaging.ImageFormat.Jpeg)
-            bmp.Dispose()
+                bmp.Save(strpic, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
             ' PersistFile holds the path of the source image, not of the converted JPEG.
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\7LogoNChangeR", "PersistFile", FileSelectionBox.Text)
 
@@ -226,8 +227,10 @@ Public Class Form1
         Label1.Text = My.Settings.TextNotification
         My.Computer.Audio.Play(My.Resources.notify, AudioPlayMode.Background)
 
-        ' The preview shows the source image, not the saved JPEG.
+        ' The preview shows the source image, not the saved JPEG. The image it replaces is released.
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = Image.FromFile(FileSelectionBox.Text)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
 
@@ -323,10 +326,11 @@ Public Class Form1
             sf.Filter = "JPEG|*.jpg"
             If sf.ShowDialog = DialogResult.OK Then
                 ' This re-encodes whatever image the preview holds as JPEG. An empty preview or a
-                ' failed save is silently ignored by the Catch below.
+                ' failed save is reported by the Catch below.
                 PictureBox1.Image.Save(sf.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
         Catch ex As Exception
+            MsgBox("Extract Failed!" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Extract Failed!")
         End Try
     End Sub
 
