@@ -50,6 +50,11 @@ Public Class Form1Tests
         Assert.Equal(New Size(64, 48), form.PictureBox1.Image.Size)
         Assert.True(IO.File.Exists(InstalledJpeg))
         Assert.True(form.Panel1.Visible)
+
+        'Picking again stores the settings: the texts read before stay the texts stored.
+        Answering(Sub() form.MenuItem4.PerformClick(), Sub(box) Choose(box, file))
+        Settings.Reload()
+        Assert.Equal("Background Image Applied SuccesFully!", Settings.TextNotification)
     End Sub
 
     <Fact>
