@@ -34,7 +34,7 @@ Partial Class Form1
         Me.UseScreenCheck = New System.Windows.Forms.CheckBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
-        Me.SetBacgrkoundBtn = New System.Windows.Forms.ToolStripButton
+        Me.SetBackgroundBtn = New System.Windows.Forms.ToolStripButton
         Me.RestoreBackgroundBtn = New System.Windows.Forms.ToolStripButton
         Me.PreviewBtn = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
@@ -207,15 +207,15 @@ Partial Class Form1
         Me.PictureBox1.TabStop = False
         Me.PictureBox1.WaitOnLoad = True
         '
-        'SetBacgrkoundBtn
+        'SetBackgroundBtn
         '
-        Me.SetBacgrkoundBtn.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SetBacgrkoundBtn.Image = Global._7LogoNChangeR_INC.My.Resources.Resources.Open
-        Me.SetBacgrkoundBtn.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.SetBacgrkoundBtn.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.SetBacgrkoundBtn.Name = "SetBacgrkoundBtn"
-        Me.SetBacgrkoundBtn.Size = New System.Drawing.Size(159, 35)
-        Me.SetBacgrkoundBtn.Text = "Set Background Image"
+        Me.SetBackgroundBtn.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SetBackgroundBtn.Image = Global._7LogoNChangeR_INC.My.Resources.Resources.Open
+        Me.SetBackgroundBtn.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.SetBackgroundBtn.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SetBackgroundBtn.Name = "SetBackgroundBtn"
+        Me.SetBackgroundBtn.Size = New System.Drawing.Size(159, 35)
+        Me.SetBackgroundBtn.Text = "Set Background Image"
         '
         'RestoreBackgroundBtn
         '
@@ -548,7 +548,7 @@ Partial Class Form1
     Friend WithEvents UseScreenCheck As System.Windows.Forms.CheckBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents SetBacgrkoundBtn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SetBackgroundBtn As System.Windows.Forms.ToolStripButton
     Friend WithEvents RestoreBackgroundBtn As System.Windows.Forms.ToolStripButton
     Friend WithEvents PreviewBtn As System.Windows.Forms.ToolStripButton
     Friend WithEvents SettingsBtn As System.Windows.Forms.ToolStripButton
