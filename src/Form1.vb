@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 Imports System.Drawing.Imaging
-Imports system.IO
+Imports System.IO
 Imports System.Runtime.InteropServices
 
 Public Class Form1
